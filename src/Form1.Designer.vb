@@ -262,6 +262,7 @@ Partial Class Form1
         Me.Controls.Add(Me.btnBreak)
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedSingle
         Me.Icon = CType(resources.GetObject("$this.Icon"), System.Drawing.Icon)
+        Me.KeyPreview = True
         Me.Name = "Form1"
         Me.Text = "ManiacMiner v1.0"
         Me.ResumeLayout(False)

@@ -319,9 +319,8 @@ Public Class Form1
 
     Private Sub Form1_KeyDown(sender As Object, e As KeyEventArgs) Handles Me.KeyDown
         If e.KeyCode = Keys.Escape Then
-            ' Settings hold only what TmrSave_Tick last copied in. End stops at once, so this save
-            ' must come first.
-            My.Settings.Save()
+            ' End stops at once, so the game is copied into the settings and saved first.
+            TmrSave_Tick(sender, e)
             End
         End If
     End Sub
