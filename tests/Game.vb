@@ -4,7 +4,7 @@
 
 Friend Module Game
 
-    Private ReadOnly Settings As Global.BlockClicker.My.MySettings = OpenSettings()
+    Friend ReadOnly Settings As Global.BlockClicker.My.MySettings = OpenSettings()
 
     Friend Function NewHome() As String
         Dim folder = Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())

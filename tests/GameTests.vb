@@ -1,11 +1,5 @@
 Public Class GameTests
 
-    Private ReadOnly Property Saved As Global.BlockClicker.My.MySettings
-        Get
-            Return Global.BlockClicker.My.MySettings.Default
-        End Get
-    End Property
-
     <Fact>
     Public Sub StartOpensWithArtAndSavedProgress()
         Using form = NewGame(Sub(s)
@@ -32,16 +26,17 @@ Public Class GameTests
                                  s.pics = 20
                                  s.ores = 20
                              End Sub)
-            Raise(form.btnBreak, "OnMouseDown", New MouseEventArgs(MouseButtons.Left, 1, 5, 5, 0))
+            Dim press As New MouseEventArgs(MouseButtons.Left, 1, 5, 5, 0)
+            Raise(form.btnBreak, "OnMouseDown", press)
             Assert.True(form.lblClick.Visible)
             Assert.Equal("+1", form.lblClick.Text)
-            Raise(form.btnBreak, "OnMouseUp", New MouseEventArgs(MouseButtons.Left, 1, 5, 5, 0))
+            Raise(form.btnBreak, "OnMouseUp", press)
             Assert.False(form.lblClick.Visible)
 
             form.btnBreak.PerformClick()
             Tick(form.tmrBux)
             Assert.Equal("3 Bux", form.lblBux.Text)
-            Raise(form.btnBreak, "OnMouseDown", New MouseEventArgs(MouseButtons.Left, 1, 5, 5, 0))
+            Raise(form.btnBreak, "OnMouseDown", press)
             Assert.Equal("+3", form.lblClick.Text)
         End Using
     End Sub
@@ -110,28 +105,28 @@ Public Class GameTests
             Tick(form.tmrBux)
             Assert.Equal("12 BPS", form.lblBps.Text)
             Assert.False(form.btnUpSP.Visible)
-            Assert.True(Saved.stonepic)
+            Assert.True(Settings.stonepic)
             Assert.Equal({coalTop - 60, ironPickTop - 60, ironTop - 60}, {form.btnUpC.Top, form.btnUpIP.Top, form.btnUPIO.Top})
 
             form.btnUpC.PerformClick()
             Tick(form.tmrBux)
             Assert.Equal("22 BPS", form.lblBps.Text)
             Assert.False(form.btnUpC.Visible)
-            Assert.True(Saved.coal)
+            Assert.True(Settings.coal)
             Assert.Equal({ironPickTop - 120, ironTop - 120}, {form.btnUpIP.Top, form.btnUPIO.Top})
 
             form.btnUpIP.PerformClick()
             Tick(form.tmrBux)
             Assert.Equal("24 BPS", form.lblBps.Text)
             Assert.False(form.btnUpIP.Visible)
-            Assert.True(Saved.ironpic)
+            Assert.True(Settings.ironpic)
             Assert.Equal(ironTop - 180, form.btnUPIO.Top)
 
             form.btnUPIO.PerformClick()
             Tick(form.tmrBux)
             Assert.Equal("44 BPS", form.lblBps.Text)
             Assert.False(form.btnUPIO.Visible)
-            Assert.True(Saved.iron)
+            Assert.True(Settings.iron)
         End Using
     End Sub
 
