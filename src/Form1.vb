@@ -176,7 +176,7 @@ Public Class Form1
 
         villages += 1
 
-        btnVil.Text = "Buy a Workers" & vbCrLf & "Cost: " & v & vbCrLf & "Owned: " & villages
+        btnVil.Text = "Buy a Worker" & vbCrLf & "Cost: " & v & vbCrLf & "Owned: " & villages
 
     End Sub
 
@@ -263,6 +263,29 @@ Public Class Form1
         carts = My.Settings.carts
         mines = My.Settings.mines
         villages = My.Settings.workers
+
+        ' Each producer bought raised its cost by 15%, so the costs are rebuilt from the loaded
+        ' counts and shown on the buttons as the buy handlers show them.
+        For i = 1 To pics
+            p *= 1.15
+        Next
+        For i = 1 To ores
+            o *= 1.15
+        Next
+        For i = 1 To carts
+            c *= 1.15
+        Next
+        For i = 1 To mines
+            m *= 1.15
+        Next
+        For i = 1 To villages
+            v *= 1.15
+        Next
+        btnPic.Text = "Upgrade Pickaxe" & vbCrLf & "Cost: " & p & vbCrLf & "Owned: " & pics
+        btnOre.Text = "Better Ore" & vbCrLf & "Cost: " & o & vbCrLf & "Owned: " & ores & vbCrLf
+        btnCart.Text = "Buy Minecart" & vbCrLf & "Cost: " & c & vbCrLf & "Owned: " & carts & vbCrLf
+        btnMines.Text = "Buy a Mine" & vbCrLf & "Cost: " & m & vbCrLf & "Owned: " & mines & vbCrLf
+        btnVil.Text = "Buy a Worker" & vbCrLf & "Cost: " & v & vbCrLf & "Owned: " & villages
 
         ' This reapplies bought upgrades and mirrors the click handlers. The Top shifts add up, so
         ' the block order does not change final positions. With both coal and iron, obux ends at

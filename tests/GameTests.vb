@@ -12,6 +12,8 @@ Public Class GameTests
             Assert.NotNull(form.btnBreak.BackgroundImage)
             Assert.NotNull(form.btnPic.Image)
             Assert.NotNull(form.Icon)
+            Assert.Contains("Cost: 60" & vbCrLf & "Owned: 10", form.btnPic.Text)
+            Assert.Contains("Cost: 1265" & vbCrLf & "Owned: 1", form.btnCart.Text)
 
             Tick(form.tmrBux)
             Assert.Equal("10 BPS", form.lblBps.Text)
