@@ -16,6 +16,8 @@ Public Class Form1
     Dim io As Integer = 7500
 
     Dim power As Double = 1
+    ' The counts at the last click on the block.
+    Dim picsClicked As Integer = 0, oresClicked As Integer = 0
 
     Dim pbux As Double = 0.1
     Dim obux As Double = 1
@@ -109,20 +111,24 @@ Public Class Form1
     End Sub
 
     Private Sub BtnBreak_Click(sender As Object, e As EventArgs) Handles btnBreak.Click
-        ' This is checked on every click, so power rises on each click made while a count sits
-        ' exactly on a listed value.
-        If pics = 20 Or pics = 50 Or pics = 100 Or pics = 200 Or pics = 350 Then
+        ' Power rises at the first click made while a count sits exactly on a listed value, and
+        ' not again until that count changes.
+        If pics = picsClicked Then
+        ElseIf pics = 20 Or pics = 50 Or pics = 100 Or pics = 200 Or pics = 350 Then
             power += 1
         ElseIf pics = 500 Or pics = 1000 Then
-            ' This adds 1% of the current bps. At 200 BPS, each such click adds 2 to power.
+            ' This adds 1% of the current bps. At 200 BPS, such a click adds 2 to power.
             power += bps * 0.01
         End If
+        picsClicked = pics
 
-        If ores = 20 Or ores = 50 Or ores = 100 Or ores = 200 Or ores = 350 Then
+        If ores = oresClicked Then
+        ElseIf ores = 20 Or ores = 50 Or ores = 100 Or ores = 200 Or ores = 350 Then
             power += 1
         ElseIf ores = 500 Or ores = 1000 Then
             power += bps * 0.01
         End If
+        oresClicked = ores
 
         bux += power
     End Sub

@@ -40,6 +40,10 @@ Public Class GameTests
             Assert.Equal("3 Bux", form.lblBux.Text)
             Raise(form.btnBreak, "OnMouseDown", press)
             Assert.Equal("+3", form.lblClick.Text)
+
+            form.btnBreak.PerformClick()
+            Tick(form.tmrBux)
+            Assert.Equal("6 Bux", form.lblBux.Text)
         End Using
     End Sub
 
