@@ -106,6 +106,9 @@ Public Class Form1
         My.Settings.mines = mines
         ' The villages count is stored under the workers setting.
         My.Settings.workers = villages
+        My.Settings.power = power
+        My.Settings.picsClicked = picsClicked
+        My.Settings.oresClicked = oresClicked
 
         My.Settings.Save()
     End Sub
@@ -269,6 +272,9 @@ Public Class Form1
         carts = My.Settings.carts
         mines = My.Settings.mines
         villages = My.Settings.workers
+        power = My.Settings.power
+        picsClicked = My.Settings.picsClicked
+        oresClicked = My.Settings.oresClicked
 
         ' Each producer bought raised its cost by 15%, so the costs are rebuilt from the loaded
         ' counts and shown on the buttons as the buy handlers show them.
@@ -368,6 +374,9 @@ Public Class Form1
             My.Settings.carts = vbEmpty
             My.Settings.mines = vbEmpty
             My.Settings.workers = vbEmpty
+            My.Settings.power = 1
+            My.Settings.picsClicked = vbEmpty
+            My.Settings.oresClicked = vbEmpty
             My.Settings.iron = Nothing
             My.Settings.ironpic = Nothing
             My.Settings.coal = Nothing

@@ -44,6 +44,15 @@ Public Class GameTests
             form.btnBreak.PerformClick()
             Tick(form.tmrBux)
             Assert.Equal("6 Bux", form.lblBux.Text)
+
+            Tick(form.tmrSave)
+            Using again = Reopen()
+                Raise(again.btnBreak, "OnMouseDown", press)
+                Assert.Equal("+3", again.lblClick.Text)
+                again.btnBreak.PerformClick()
+                Tick(again.tmrBux)
+                Assert.Equal("9 Bux", again.lblBux.Text)
+            End Using
         End Using
     End Sub
 

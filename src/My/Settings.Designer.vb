@@ -170,6 +170,42 @@ Namespace My
                 Me("stonepic") = value
             End Set
         End Property
+        
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("1")>  _
+        Public Property power() As Double
+            Get
+                Return CType(Me("power"),Double)
+            End Get
+            Set
+                Me("power") = value
+            End Set
+        End Property
+        
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("0")>  _
+        Public Property picsClicked() As Integer
+            Get
+                Return CType(Me("picsClicked"),Integer)
+            End Get
+            Set
+                Me("picsClicked") = value
+            End Set
+        End Property
+        
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("0")>  _
+        Public Property oresClicked() As Integer
+            Get
+                Return CType(Me("oresClicked"),Integer)
+            End Get
+            Set
+                Me("oresClicked") = value
+            End Set
+        End Property
     End Class
 End Namespace
 
