@@ -2,7 +2,7 @@ Public Class Form1
 
     Dim bps As Double, bux As Double = 0
 
-    Dim pics As Integer = 0, ores As Integer = 0, carts As Integer = 0, mines As Integer = 0, villages As Integer = 0
+    Dim pics As Integer = 0, ores As Integer = 0, carts As Integer = 0, mines As Integer = 0, workers As Integer = 0
 
     Dim p As Integer = 15
     Dim o As Integer = 100
@@ -30,7 +30,7 @@ Public Class Form1
     Private Sub TmrBux_Tick(sender As Object, e As EventArgs) Handles tmrBux.Tick
         ' bps is rebuilt from the owned counts on every tick, so the value loaded from settings
         ' lasts only until the first tick.
-        bps = pbux * pics + obux * ores + cbux * carts + mbux * mines + vbux * villages
+        bps = pbux * pics + obux * ores + cbux * carts + mbux * mines + vbux * workers
 
         ' tmrBux fires every 10 ms, so adding a hundredth of bps per tick aims at bps per second
         ' of wall time.
@@ -104,8 +104,7 @@ Public Class Form1
         My.Settings.ores = ores
         My.Settings.carts = carts
         My.Settings.mines = mines
-        ' The villages count is stored under the workers setting.
-        My.Settings.workers = villages
+        My.Settings.workers = workers
         My.Settings.power = power
         My.Settings.picsClicked = picsClicked
         My.Settings.oresClicked = oresClicked
@@ -183,9 +182,9 @@ Public Class Form1
 
         v *= 1.15
 
-        villages += 1
+        workers += 1
 
-        btnVil.Text = "Buy a Worker" & vbCrLf & "Cost: " & v & vbCrLf & "Owned: " & villages
+        btnVil.Text = "Buy a Worker" & vbCrLf & "Cost: " & v & vbCrLf & "Owned: " & workers
 
     End Sub
 
@@ -271,7 +270,7 @@ Public Class Form1
         ores = My.Settings.ores
         carts = My.Settings.carts
         mines = My.Settings.mines
-        villages = My.Settings.workers
+        workers = My.Settings.workers
         power = My.Settings.power
         picsClicked = My.Settings.picsClicked
         oresClicked = My.Settings.oresClicked
@@ -290,14 +289,14 @@ Public Class Form1
         For i = 1 To mines
             m *= 1.15
         Next
-        For i = 1 To villages
+        For i = 1 To workers
             v *= 1.15
         Next
         btnPic.Text = "Upgrade Pickaxe" & vbCrLf & "Cost: " & p & vbCrLf & "Owned: " & pics
         btnOre.Text = "Better Ore" & vbCrLf & "Cost: " & o & vbCrLf & "Owned: " & ores & vbCrLf
         btnCart.Text = "Buy Minecart" & vbCrLf & "Cost: " & c & vbCrLf & "Owned: " & carts & vbCrLf
         btnMines.Text = "Buy a Mine" & vbCrLf & "Cost: " & m & vbCrLf & "Owned: " & mines & vbCrLf
-        btnVil.Text = "Buy a Worker" & vbCrLf & "Cost: " & v & vbCrLf & "Owned: " & villages
+        btnVil.Text = "Buy a Worker" & vbCrLf & "Cost: " & v & vbCrLf & "Owned: " & workers
 
         ' This reapplies bought upgrades and mirrors the click handlers. The Top shifts add up, so
         ' the block order does not change final positions. With both coal and iron, obux ends at
